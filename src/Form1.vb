@@ -2,14 +2,11 @@ Public Class Form1
 
     Private Sub SearchBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBtn.Click
 
-        WebBrowser1.Navigate("www.homepage-finder.example")
+        WebBrowser1.Navigate("www.homepage-finder.example/search?q=" & Uri.EscapeDataString(TextBox1.Text))
 
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-
-        ' The typed text is ignored; every edit reloads the same page.
-        WebBrowser1.Navigate("www.homepage-finder.example")
 
     End Sub
 
@@ -20,15 +17,11 @@ Public Class Form1
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoBtn.Click
 
-        WebBrowser1.Navigate("www.facebook.com")
+        WebBrowser1.Navigate(addressTxt.Text)
 
     End Sub
 
     Private Sub addressTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addressTxt.TextChanged
-
-        ' Runs on every edit, including the designer's initial text, so each partial entry is
-        ' navigated.
-        WebBrowser1.Navigate(addressTxt.Text)
 
     End Sub
 End Class

@@ -23,39 +23,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub GoButtonOpensFacebook()
-        Using window As New RecordedForm()
-            window.Addresses.Clear()
-            window.GoBtn.PerformClick()
-            Assert.Equal({"www.facebook.com"}, window.Addresses)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub SearchButtonOpensHomepageFinder()
-        Using window As New RecordedForm()
-            window.Addresses.Clear()
-            window.SearchBtn.PerformClick()
-            Assert.Equal({"www.homepage-finder.example"}, window.Addresses)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub EachEditOfSearchBoxOpensHomepageFinder()
-        Using window As New RecordedForm()
-            window.Addresses.Clear()
-            window.TextBox1.AppendText("cats")
-            window.TextBox1.AppendText(" and dogs")
-            Assert.Equal({"www.homepage-finder.example", "www.homepage-finder.example"}, window.Addresses)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub EachEditOfAddressBoxOpensTheTextInTheBox()
+    Public Sub GoButtonOpensTheAddressTypedInTheBox()
         Using window As New RecordedForm()
             window.addressTxt.Text = "example.org"
             window.addressTxt.AppendText("/news")
-            Assert.Equal({"Enter a web adress...", "example.org", "example.org/news"}, window.Addresses)
+            Assert.Empty(window.Addresses)
+            window.GoBtn.PerformClick()
+            Assert.Equal({"example.org/news"}, window.Addresses)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchButtonSearchesForTheTermTypedInTheBox()
+        Using window As New RecordedForm()
+            window.TextBox1.AppendText("cats")
+            window.TextBox1.AppendText(" & dogs")
+            Assert.Empty(window.Addresses)
+            window.SearchBtn.PerformClick()
+            Assert.Equal({"www.homepage-finder.example/search?q=cats%20%26%20dogs"}, window.Addresses)
         End Using
     End Sub
 
