@@ -12,10 +12,7 @@ Public Class Form1
 
 
 
-    ''' <summary>
-    ''' Handles GoBtn despite its name.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoBtn.Click
+    Private Sub GoBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoBtn.Click
 
         WebBrowser1.Navigate(addressTxt.Text)
 
